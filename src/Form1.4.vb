@@ -366,7 +366,7 @@ Partial Public Class Form1
                         End While
                         geluidfiles.PlaySoundFile(bommengeluid)
                         velden(xint, yint).BackColor = Color.White
-                        velden(xint, yint).Image = Image.FromFile(".\bommen.gif")
+                        velden(xint, yint).Image = Image.FromFile("bommen.gif")
                         ' This square is kept for Timer2, which repaints it red on every tick.
                         eerstebom = velden(xint, yint)
                         Timer2.Enabled = True
@@ -460,8 +460,8 @@ Partial Public Class Form1
                 timer = False
                 Label4.Width = 288
                 Label4.Height = 240
-                Label4.Image = Image.FromFile(".\gefeliciteerd.gif")
-                geluidfiles.PlaySoundFile(".\applause.wav")
+                Label4.Image = Image.FromFile("gefeliciteerd.gif")
+                geluidfiles.PlaySoundFile("applause.wav")
             ElseIf bommennogtegaan <= 0 Then
                 ' This is reached when all flags are placed but more squares than mines are still
                 ' closed.
@@ -694,7 +694,7 @@ Partial Public Class Form1
                 While blubber < 50
                     If vakjesmetbom(farben, blubber).Name <> "Button103" Then
                         vakjesmetbom(farben, blubber).BackColor = Color.White
-                        vakjesmetbom(farben, blubber).Image = Image.FromFile(".\bommen.gif")
+                        vakjesmetbom(farben, blubber).Image = Image.FromFile("bommen.gif")
                         geluidfiles.PlaySoundFile(bommengeluid)
                         While vlag <= 99
                             If stopboem(vlag).Name = "Button103" Then

@@ -209,7 +209,7 @@ Partial Public Class Form1
     ''' A relative path resolves against the process working directory, not the folder that holds
     ''' the executable.
     ''' </summary>
-    Dim bommengeluid As String = ".\bomb.wav"
+    Dim bommengeluid As String = "bomb.wav"
     ''' <summary>
     ''' Bounds 18 and 50 give 19 by 51 = 969 slots, independent of the grid size.
     ''' </summary>
