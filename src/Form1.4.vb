@@ -633,7 +633,7 @@ Partial Public Class Form1
         TextBox3.TabIndex = 45
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
         If Not IsNumeric(TextBox3.Text) Then
             TextBox3.Text = ""
         End If
