@@ -64,8 +64,8 @@ Public Class VeldTests
                 i += 1
             End While
             Dim open As List(Of Integer) = leeg.SelectMany(Function(n) Buren(n, False).Concat(Buren(n, True).Where(Function(m) spel.Inhoud(m) <> "0"))).Union(leeg).ToList()
-            Dim getal As Integer = Enumerable.Range(1, 100).First(Function(n) spel.Inhoud(n) <> "bom" And spel.Inhoud(n) <> "0" And Not open.Contains(n))
-            Dim vlag As Integer = open.First(Function(n) n <> nul)
+            Dim getal As Integer = Enumerable.Range(1, 100).First(Function(n) spel.Inhoud(n) <> "bom" And spel.Inhoud(n) <> "0")
+            Dim vlag As Integer = open.First(Function(n) n <> nul And n <> getal)
 
             spel.Klik(spel.Vakje(getal))
             Assert.Equal(spel.Inhoud(getal), spel.Tekst("Button" & getal))
