@@ -22,7 +22,7 @@ Public Class MenuTests
             Assert.Equal(25, spel.Bommen().Count)
 
             spel.Menu("MenuItem7")
-            spel.Klik(spel.Op(Function() spel.Form.PointToScreen(New Point(30, 150))))
+            spel.Klik(spel.LeegePlek())
             Assert.Equal(New Size(0, 0), spel.Maat("Label1"))
             Assert.True(spel.Veld("bommenaan"))
         End Using
@@ -69,7 +69,7 @@ Public Class MenuTests
                     Assert.Equal(Color.White, spel.Kleur(n))
                     Assert.Equal(If(spel.Inhoud(n) = "0", "", spel.Inhoud(n)), spel.Tekst("Button" & n))
                 End If
-                spel.Wijs(spel.Op(Function() spel.Form.PointToScreen(New Point(30, 150))))
+                spel.Wijs(spel.LeegePlek())
                 Assert.Equal(Color.Blue, spel.Kleur(n))
                 Assert.Equal("", spel.Tekst("Button" & n))
             Next

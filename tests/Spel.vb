@@ -10,6 +10,8 @@ Imports System.Threading
 Public Class Spel
     Implements IDisposable
 
+    Private Const Verborgen As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+
     Public ReadOnly Form As mijnenveger.Form1
     Public ReadOnly Draad As Thread
 
@@ -27,14 +29,18 @@ Public Class Spel
         Return CType(Form.Invoke(f), T)
     End Function
 
+    Private Shared Function VeldInfo(ByVal naam As String) As FieldInfo
+        Return GetType(mijnenveger.Form1).GetField(naam, Verborgen)
+    End Function
+
     ''' <summary>A private field of the form, such as bommen or bommenaan.</summary>
     Public Function Veld(ByVal naam As String) As Object
-        Dim info As FieldInfo = GetType(mijnenveger.Form1).GetField(naam, BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim info As FieldInfo = VeldInfo(naam)
         Return Op(Function() info.GetValue(Form))
     End Function
 
     Public Sub Zet(ByVal naam As String, ByVal waarde As Object)
-        Dim info As FieldInfo = GetType(mijnenveger.Form1).GetField(naam, BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim info As FieldInfo = VeldInfo(naam)
         Op(Function()
                info.SetValue(Form, waarde)
                Return 0
@@ -86,6 +92,11 @@ Public Class Spel
         Return Op(Function() c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2)))
     End Function
 
+    ''' <summary>A spot on the form itself, left of the field and below the clock.</summary>
+    Public Function LeegePlek() As Point
+        Return Op(Function() Form.PointToScreen(New Point(30, 150)))
+    End Function
+
     ''' <summary>Presses mouse button knop (1 left, 3 right) at p, or over the middle of c.</summary>
     Public Sub Klik(ByVal p As Point, Optional ByVal knop As Integer = 1)
         Wijs(p)
@@ -115,7 +126,7 @@ Public Class Spel
     End Sub
 
     Public Sub Menu(ByVal naam As String)
-        Dim item As MenuItem = CType(GetType(mijnenveger.Form1).GetProperty(naam, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Form), MenuItem)
+        Dim item As MenuItem = CType(GetType(mijnenveger.Form1).GetProperty(naam, Verborgen).GetValue(Form), MenuItem)
         Op(Function()
                item.PerformClick()
                Return 0
