@@ -619,7 +619,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Clicking the form closes the mine-count panel without applying it.
+    ''' Clicking the form closes the mine-count panel without applying it. Start is disabled only
+    ''' while the panel is open, so after a loss or a win the field stays blocked.
     ''' </summary>
     Private Sub Form1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
         Label1.Width = 0
@@ -628,7 +629,7 @@ Partial Public Class Form1
         TextBox3.Height = 0
         Button102.Width = 0
         Button102.Height = 0
-        bommenaan = True
+        If Button101.Enabled = False Then bommenaan = True
         Button101.Enabled = True
         TextBox3.TabIndex = 45
     End Sub
@@ -690,6 +691,10 @@ Partial Public Class Form1
         ' starts at 1, so ring 0 is never replayed here; the clicked mine is shown through
         ' eerstebom.
         While farben <= 18
+            ' einde1 tells Timer3 to switch off Timer2 once the search reaches ring 18, the last.
+            If farben = 18 Then
+                einde1 = True
+            End If
             If vakjesmetbom(farben, 0).Name <> "Button103" Then
                 While blubber < 50
                     If vakjesmetbom(farben, blubber).Name <> "Button103" Then
@@ -715,10 +720,6 @@ Partial Public Class Form1
                 farben = 99
             Else
                 farben += 1
-            End If
-            ' einde1 tells Timer3 to switch off Timer2 once the search has run up to ring 18.
-            If farben = 18 Then
-                einde1 = True
             End If
         End While
     End Sub
