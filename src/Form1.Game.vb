@@ -6,8 +6,6 @@ Imports Microsoft.VisualBasic.DateAndTime
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim geluidfiles As New SoundClass
-
         ' ButtonN sits at x = (N - 1) mod 10, y = (N - 1) \ 10. Button_MouseDown derives the
         ' square from the button name by this rule, so this table and the button names must stay
         ' in step.
@@ -125,7 +123,6 @@ Partial Public Class Form1
         Dim j As Integer = 0
         Dim aantbomhier As Integer
         Dim x, y As Integer
-        Dim geen As Image
 
         tellervooranimatie = 1
         tellervoorbommenzoeken = 0
@@ -148,8 +145,8 @@ Partial Public Class Form1
             groenaan(x, y) = False
             velden(x, y).Text = "1"
             velden(x, y).BackColor = Color.Blue
-            ' geen is never assigned, so this clears any picture left from the last game.
-            velden(x, y).Image = geen
+            ' This clears any picture left from the last game.
+            velden(x, y).Image = Nothing
             velden(x, y).Text = ""
             i = i + 1
         End While
@@ -282,21 +279,18 @@ Partial Public Class Form1
             Button68.MouseDown, Button69.MouseDown, Button70.MouseDown, Button71.MouseDown, Button72.MouseDown, Button73.MouseDown, Button74.MouseDown, Button75.MouseDown, Button76.MouseDown, Button77.MouseDown, Button78.MouseDown, Button79.MouseDown, _
             Button80.MouseDown, Button81.MouseDown, Button82.MouseDown, Button83.MouseDown, Button84.MouseDown, Button85.MouseDown, Button86.MouseDown, Button87.MouseDown, Button88.MouseDown, Button89.MouseDown, Button90.MouseDown, Button91.MouseDown, _
             Button92.MouseDown, Button93.MouseDown, Button94.MouseDown, Button95.MouseDown, Button96.MouseDown, Button97.MouseDown, Button98.MouseDown, Button99.MouseDown, Button100.MouseDown
-        Dim vlag, f, g As Integer
+        Dim vlag As Integer
         Dim vlag2 As Integer = 0
         Dim pushmouse As String
-        Dim tel As Integer
         Dim aantbomhier As Integer
         Dim juisteknop As Integer = 100
         Dim h As String
         Dim geluidfiles As New SoundClass
         Dim b As Integer = 1
-        Dim x, y As String
         Dim xint, yint As Integer
         Dim x1 As Integer = 0
         Dim xbulk, ybulk As Integer
         Dim y1 As Integer = 0
-        Dim vlag5 As Integer = 0
 
         ' Control.MouseButtons is a flags value, and CStr gives its number: Right is 2097152 and
         ' Left is 1048576. Cutting the six digits after the first leaves "2" for the right button
@@ -667,18 +661,17 @@ Partial Public Class Form1
         Dim farben As Integer = tellervooranimatie
         Dim blubber As Integer
         Dim vlag As Integer
-        Dim boem As Image
         Dim geluidfiles As New SoundClass
 
         blubber = 0
 
-        ' boem is never assigned, so this and the loop below clear the pictures of every mine
-        ' already exploded while turning them red. The scan stops at the first Button103 slot.
-        eerstebom.Image = boem
+        ' This and the loop below clear the pictures of every mine already exploded while turning
+        ' them red. The scan stops at the first Button103 slot.
+        eerstebom.Image = Nothing
         eerstebom.BackColor = Color.Red
         While blubber < 99
             If stopboem(blubber).Name <> "Button103" Then
-                stopboem(blubber).Image = boem
+                stopboem(blubber).Image = Nothing
                 stopboem(blubber).BackColor = Color.Red
                 blubber += 1
             Else
