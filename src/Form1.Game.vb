@@ -512,12 +512,12 @@ Partial Public Class Form1
     ''' <summary>
     ''' A flagged square opened by the flood fill loses its flag and returns it to the counter.
     ''' </summary>
-    Private Function groenvakjeopenen(ByVal x As Integer, ByVal y As Integer)
+    Private Sub groenvakjeopenen(ByVal x As Integer, ByVal y As Integer)
         If groenaan(x, y) = True Then
             groenaan(x, y) = False
             bommennogtegaan += 1
         End If
-    End Function
+    End Sub
 
     ''' <summary>
     ''' This returns True only when (x, y) is not yet in the queue. The queue always holds at least
