@@ -282,7 +282,7 @@ Partial Public Class Form1
         Dim vlag As Integer
         Dim vlag2 As Integer = 0
         Dim pushmouse As String
-        Dim aantbomhier As Integer
+        Dim afstand As Integer
         Dim juisteknop As Integer = 100
         Dim h As String
         Dim geluidfiles As New SoundClass
@@ -341,13 +341,13 @@ Partial Public Class Form1
                                 ' Clicked (2, 3) and mine (7, 9) give 5 + 6 = 11. Each mine is
                                 ' filed under its distance so Timer2 can explode them ring by ring
                                 ' outward. The clicked mine itself lands in ring 0.
-                                aantbomhier = positiefmaken(xint - x1) + positiefmaken(yint - y1)
+                                afstand = positiefmaken(xint - x1) + positiefmaken(yint - y1)
                                 tellervoorbommenzoeken += 1
                                 ' The mine takes the first free slot of its ring, marked by
                                 ' Button103, so a ring holds at most 51 mines.
                                 While vlag2 <= 50
-                                    If vakjesmetbom(aantbomhier, vlag2).Name = "Button103" Then
-                                        vakjesmetbom(aantbomhier, vlag2) = velden(x1, y1)
+                                    If vakjesmetbom(afstand, vlag2).Name = "Button103" Then
+                                        vakjesmetbom(afstand, vlag2) = velden(x1, y1)
                                         vlag2 = 51
                                     Else
                                         vlag2 += 1
@@ -658,61 +658,61 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Dim farben As Integer = tellervooranimatie
-        Dim blubber As Integer
+        Dim afstand As Integer = tellervooranimatie
+        Dim plek As Integer
         Dim vlag As Integer
         Dim geluidfiles As New SoundClass
 
-        blubber = 0
+        plek = 0
 
         ' This and the loop below clear the pictures of every mine already exploded while turning
         ' them red. The scan stops at the first Button103 slot.
         eerstebom.Image = Nothing
         eerstebom.BackColor = Color.Red
-        While blubber < 99
-            If stopboem(blubber).Name <> "Button103" Then
-                stopboem(blubber).Image = Nothing
-                stopboem(blubber).BackColor = Color.Red
-                blubber += 1
+        While plek < 99
+            If stopboem(plek).Name <> "Button103" Then
+                stopboem(plek).Image = Nothing
+                stopboem(plek).BackColor = Color.Red
+                plek += 1
             Else
-                blubber = 100
+                plek = 100
             End If
         End While
-        blubber = 0
+        plek = 0
         ' The search walks forward from the ring after the last one shown and skips empty rings in
         ' the same tick, so each tick explodes exactly one non-empty ring. tellervooranimatie
         ' starts at 1, so ring 0 is never replayed here; the clicked mine is shown through
         ' eerstebom.
-        While farben <= 18
+        While afstand <= 18
             ' einde1 tells Timer3 to switch off Timer2 once the search reaches ring 18, the last.
-            If farben = 18 Then
+            If afstand = 18 Then
                 einde1 = True
             End If
-            If vakjesmetbom(farben, 0).Name <> "Button103" Then
-                While blubber < 50
-                    If vakjesmetbom(farben, blubber).Name <> "Button103" Then
-                        vakjesmetbom(farben, blubber).BackColor = Color.White
-                        vakjesmetbom(farben, blubber).Image = Image.FromFile("bommen.gif")
+            If vakjesmetbom(afstand, 0).Name <> "Button103" Then
+                While plek < 50
+                    If vakjesmetbom(afstand, plek).Name <> "Button103" Then
+                        vakjesmetbom(afstand, plek).BackColor = Color.White
+                        vakjesmetbom(afstand, plek).Image = Image.FromFile("bommen.gif")
                         geluidfiles.PlaySoundFile(bommengeluid)
                         While vlag <= 99
                             If stopboem(vlag).Name = "Button103" Then
-                                stopboem(vlag) = vakjesmetbom(farben, blubber)
+                                stopboem(vlag) = vakjesmetbom(afstand, plek)
                                 vlag = 100
                             Else
                                 vlag += 1
                             End If
                         End While
                         vlag = 0
-                        blubber += 1
+                        plek += 1
                     Else
-                        blubber = 51
+                        plek = 51
                     End If
                 End While
 
-                tellervooranimatie = farben + 1
-                farben = 99
+                tellervooranimatie = afstand + 1
+                afstand = 99
             Else
-                farben += 1
+                afstand += 1
             End If
         End While
     End Sub
