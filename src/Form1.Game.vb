@@ -299,7 +299,7 @@ Partial Public Class Form1
         pushmouse = pushmouse.Remove(1, 6)
         ' The square comes from the button's name. "Button37" gives 37, so x = 36 mod 10 = 6 and y
         ' = 36 \ 10 = 3, which is velden(6, 3), the same cell Form1_Load assigned.
-        h = CInt(CType(sender, System.Windows.Forms.Button).Name.TrimStart("B"c, "u"c, "t"c, "o"c, "n"c))
+        h = CType(sender, System.Windows.Forms.Button).Name.TrimStart("B"c, "u"c, "t"c, "o"c, "n"c)
         xint = CInt(h) - 1 - Int((CInt(h) - 1) / 10) * 10
         yint = Int((CInt(h) - 1) / 10)
 
