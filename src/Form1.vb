@@ -30,7 +30,7 @@ Partial Public Class Form1
         MyBase.Dispose(disposing)
     End Sub
 
-    'Windows Form Designer required by the Windows Form Designer
+    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
